@@ -114,10 +114,10 @@ Public Class Rename_Files
         Dim none_path_file_name As String
         Dim j As Integer
         For Each file_name As String In My.Computer.FileSystem.GetFiles(path_lbl.Text + "\")
-            ' InStrRev gives the 1-based position of the last "\", which as a 0-based index is the
-            ' first character after it. Example: "C:\a\b.txt" has its last "\" at 5, so
-            ' Substring(5) gives "b.txt".
-            none_path_file_name = file_name.Substring((InStrRev(file_name, "\")))
+            ' InStrRev gives the 1-based position of the last directory separator ("\" on Windows,
+            ' "/" on Linux), which as a 0-based index is the first character after it. Example:
+            ' "C:\a\b.txt" has its last "\" at 5, so Substring(5) gives "b.txt".
+            none_path_file_name = file_name.Substring((InStrRev(file_name, IO.Path.DirectorySeparatorChar)))
             j = 0
             While j < types.Length
                 ' Check extension
@@ -144,7 +144,7 @@ Public Class Rename_Files
             ' by all_types_chkbox are not read.
             If all_types_chkbox.Checked Then
                 For Each file_name As String In My.Computer.FileSystem.GetFiles(path_lbl.Text + "\")
-                    original_list.Items.Add(file_name.Substring((InStrRev(file_name, "\"))))
+                    original_list.Items.Add(file_name.Substring((InStrRev(file_name, IO.Path.DirectorySeparatorChar))))
                 Next
             Else
 
