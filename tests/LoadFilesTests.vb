@@ -1,23 +1,33 @@
 Public Class LoadFilesTests
+    Inherits WindowTest
+
+    <Fact>
+    Public Sub Select_Folder_answered_OK_shows_the_path_and_enables_Load_Files_and_Cancel_changes_nothing()
+        Assert.Single(Click("select_folder_btn", "Cancel"))
+        Assert.Equal("None", Find("path_lbl").Text)
+        Assert.False(Find("load_files_btn").Enabled)
+
+        SelectFolder()
+        Assert.Equal(Folder, Find("path_lbl").Text)
+        Assert.True(Find("load_files_btn").Enabled)
+
+        Click("select_folder_btn", "Cancel")
+        Assert.Equal(Folder, Find("path_lbl").Text)
+    End Sub
+
     <Fact>
     Public Sub Load_Files_lists_bare_names_of_the_ticked_types()
-        Dim folder As String = NewFolder("a.mkv", "b.srt", "c.jpg", "d.mp3", "e.txt")
-        Try
-            Using window As File_Renamer.Rename_Files = ShowWindow()
-                SelectFolder(window, folder)
-                CType(window.Controls("videos_chkbox"), CheckBox).Checked = True
-                ClickAnswering(window.Controls("load_files_btn"))
-                Assert.Equal({"a.mkv"}, Names(window.Controls("original_list")))
+        For Each name As String In {"a.mkv", "b.srt", "c.jpg", "d.mp3", "e.txt"}
+            IO.File.WriteAllText(IO.Path.Combine(Folder, name), "")
+        Next
+        SelectFolder()
+        Find("videos_chkbox").Checked = True
+        Click("load_files_btn")
+        Assert.Equal({"a.mkv"}, Names("original_list"))
 
-                CType(window.Controls("all_types_chkbox"), CheckBox).Checked = True
-                ClickAnswering(window.Controls("load_files_btn"))
-                Dim listed As List(Of String) = Names(window.Controls("original_list"))
-                listed.Sort()
-                Assert.Equal({"a.mkv", "b.srt", "c.jpg", "d.mp3", "e.txt"}, listed)
-                Assert.Equal("5", StatusText(window, "original_files_status_lbl"))
-            End Using
-        Finally
-            IO.Directory.Delete(folder, True)
-        End Try
+        Find("all_types_chkbox").Checked = True
+        Click("load_files_btn")
+        Assert.Equal({"a.mkv", "b.srt", "c.jpg", "d.mp3", "e.txt"}, Names("original_list").OrderBy(Function(n) n))
+        Assert.Equal("5", Find("original_files_status_lbl").Text)
     End Sub
 End Class
