@@ -45,11 +45,16 @@ Public MustInherit Class WindowTest
         Click("select_folder_btn", "OK")
     End Sub
 
-    ''' <summary>Makes the files, loads them all and moves them to "Files to rename".</summary>
-    Protected Sub LoadToRename(ParamArray files() As String)
+    ''' <summary>Makes empty files of these names in the folder.</summary>
+    Protected Sub MakeFiles(ParamArray files() As String)
         For Each name As String In files
             IO.File.WriteAllText(IO.Path.Combine(Folder, name), "")
         Next
+    End Sub
+
+    ''' <summary>Makes the files, loads them all and moves them to "Files to rename".</summary>
+    Protected Sub LoadToRename(ParamArray files() As String)
+        MakeFiles(files)
         SelectFolder()
         Find("all_types_chkbox").Checked = True
         Click("load_files_btn")

@@ -17,9 +17,7 @@ Public Class LoadFilesTests
 
     <Fact>
     Public Sub Load_Files_lists_bare_names_of_the_ticked_types()
-        For Each name As String In {"a.mkv", "b.srt", "c.jpg", "d.mp3", "e.txt"}
-            IO.File.WriteAllText(IO.Path.Combine(Folder, name), "")
-        Next
+        MakeFiles("a.mkv", "b.srt", "c.jpg", "d.mp3", "e.txt")
         SelectFolder()
         Find("videos_chkbox").Checked = True
         Click("load_files_btn")
