@@ -481,7 +481,7 @@ Public Class Rename_Files
 
     End Sub
 
-    Public Sub log(ByVal path As String, ByVal data As String)
+    Public Sub log(ByVal path As String, ByVal data As String, ByVal count As Integer)
         Dim name As String
         Try
             ' The name has only minute precision and the writer opens in append mode, so two runs
@@ -491,7 +491,7 @@ Public Class Rename_Files
             log_file.WriteLine("------  Rename Files Tool - Log File  ------")
             log_file.WriteLine("Auto created at " & Now.Day & "/" & Now.Month & "/" & Now.Year & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & " by Rename Files Tool V1.0")
             log_file.WriteLine("")
-            log_file.WriteLine("Total of " & preview_new_name_list.Items.Count.ToString & " files has been changed:")
+            log_file.WriteLine("Total of " & count.ToString & " files has been changed:")
             log_file.WriteLine("")
             log_file.WriteLine(data)
             log_file.Close()
@@ -510,21 +510,33 @@ Public Class Rename_Files
             If r = vbYes Then
 
                 Dim i As Integer = 0
+                Dim done_str As String = ""
                 ' A single Try wraps the loop, so the first failing file ends it. Files before it
-                ' stay renamed, and the log and list clearing below still run.
+                ' stay renamed, and only they are logged.
                 Try
                     For i = 0 To preview_new_name_list.Items.Count - 1
                         ' RenameFile takes the full old path but only the new name, so the file
-                        ' stays in the same folder.
-                        My.Computer.FileSystem.RenameFile((path_lbl.Text + "\" & preview_new_name_list.Items.Item(i)), new_file_names(i))
+                        ' stays in the same folder. A name the rule left as it was is passed over,
+                        ' since renaming a file to its own name throws.
+                        If new_file_names(i) <> preview_new_name_list.Items.Item(i) Then
+                            My.Computer.FileSystem.RenameFile((path_lbl.Text + "\" & preview_new_name_list.Items.Item(i)), new_file_names(i))
+                        End If
+                        done_str &= preview_new_name_list.Items.Item(i) & "  -->  " & new_file_names(i) & Chr(13)
                     Next
 
                 Catch ex As Exception
                     MsgBox("Some error occured during file rename procedure. make sure the files are not in use.")
                 End Try
-                ' Must run before the lists are cleared, since log reads the count from
-                ' preview_new_name_list.
-                log(path_lbl.Text, preview_str)
+                ' i is the index of the failing file, or the count when all were renamed.
+                log(path_lbl.Text, done_str, i)
+                If i < preview_new_name_list.Items.Count Then
+                    ' The renamed files leave the list; the failing one and those after it stay.
+                    For j As Integer = 1 To i
+                        preview_new_name_list.Items.RemoveAt(0)
+                    Next
+                    rename_files_status_lbl.Text = preview_new_name_list.Items.Count
+                    Return
+                End If
                 original_list.Items.Clear()
                 preview_new_name_list.Items.Clear()
                 MsgBox("Job done." & vbCrLf & "I created a log file as a record of the changing in the same folder.", , "Finish!")

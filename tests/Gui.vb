@@ -52,14 +52,17 @@ Public MustInherit Class WindowTest
         Next
     End Sub
 
-    ''' <summary>Makes the files, loads them all and moves them to "Files to rename".</summary>
+    ''' <summary>Makes the files, loads them all and moves them one by one, in this order, to "Files to rename".</summary>
     Protected Sub LoadToRename(ParamArray files() As String)
         MakeFiles(files)
         SelectFolder()
         Find("all_types_chkbox").Checked = True
         Click("load_files_btn")
-        Find("select_all_original_chkbox").Checked = True
-        Click("in_btn")
+        Dim list As ListBox = Find("original_list")
+        For Each name As String In files
+            list.SetSelected(list.Items.IndexOf(name), True)
+            Click("in_btn")
+        Next
     End Sub
 
     ''' <summary>Focuses the box, selects its text and types the keys, each through the box's own key handling.</summary>

@@ -41,6 +41,28 @@ Public Class RenameTests
     End Sub
 
     <Fact>
+    Public Sub Rename_Files_passes_over_a_name_the_rule_left_as_it_was()
+        LoadToRename("x.avi", "ep_1.avi")
+        ChooseRule("RadioButton2", "replace_text_box_2=ep_|num_of_char_box_2=1|this_text_box_2=E")
+        Assert.Equal(3, Click("rename_files_btn", "OK", "Yes", "OK").Count)
+        Assert.Equal({"E02.avi", "x.avi"}, FilesOnDisk())
+    End Sub
+
+    <Fact>
+    Public Sub A_failed_rename_logs_only_the_files_renamed_and_keeps_the_rest_to_rename()
+        LoadToRename("1a.avi", "2a.avi", "3b.avi")
+        ChooseRule("RadioButton4", "num_of_char_box_4=1")
+        Dim shown As List(Of String) = Click("rename_files_btn", "OK", "Yes", "OK")
+        Assert.DoesNotContain(shown, Function(s) s.StartsWith("Job done"))
+        Assert.Equal({"2a.avi", "3b.avi", "a.avi"}, FilesOnDisk())
+        Dim log As String = IO.File.ReadAllText(IO.Directory.GetFiles(Folder, "changed names log *.txt").Single())
+        Assert.Contains("Total of 1 files", log)
+        Assert.Contains("1a.avi  -->  a.avi", log)
+        Assert.DoesNotContain("2a.avi", log)
+        Assert.Equal({"2a.avi", "3b.avi"}, Names("preview_new_name_list"))
+    End Sub
+
+    <Fact>
     Public Sub Preview_shows_a_line_per_file_and_renames_nothing()
         LoadToRename("a.avi", "b.mkv")
         Dim order As List(Of String) = Names("preview_new_name_list")
