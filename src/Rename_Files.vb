@@ -121,7 +121,7 @@ Public Class Rename_Files
             j = 0
             While j < types.Length
                 ' Check extension
-                If InStrRev(LCase(none_path_file_name), types(j)) > 0 Then
+                If LCase(none_path_file_name).EndsWith(types(j)) Then
                     original_list.Items.Add(none_path_file_name)
                     Exit While
                 End If
