@@ -189,7 +189,7 @@ Public Class Rename_Files
         End If
     End Sub
 
-    Private Sub replace_text2_box2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles this_text_box_2.GotFocus
+    Private Sub this_text_box2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles this_text_box_2.GotFocus
         If text_box_first_use(2) = True Then
             text_box_first_use(2) = False
             this_text_box_2.Text = ""
@@ -213,7 +213,7 @@ Public Class Rename_Files
         End If
     End Sub
 
-    Private Sub cancel_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancel_btn.Click
+    Private Sub cancel_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancel_btn.Click
         Me.Close()
     End Sub
 
