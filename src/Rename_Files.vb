@@ -350,7 +350,7 @@ Public Class Rename_Files
                             ' start 1, format "00", new name "Show" gives "Show03.avi". A name
                             ' with no dot makes Substring(-1) throw, and the catch keeps the old
                             ' name.
-                            rename_files_list(i) = New String(new_name_box_1.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_1.Text) + file_name.Substring(InStrRev(file_name, ".") - 1))
+                            rename_files_list(i) = new_name_box_1.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_1.Text) + file_name.Substring(InStrRev(file_name, ".") - 1)
                         Catch ex As Exception
                             rename_files_list(i) = file_name
                         End Try
@@ -373,7 +373,7 @@ Public Class Rename_Files
                             old_string_to_replace = file_name.Substring(InStr(file_name, replace_text_box_2.Text) - 1, old_string_length + Convert.ToInt32(num_of_char_box_2.Text))
                             ' String.Replace swaps every occurrence of the cut text in the name,
                             ' and the counter goes right after the new text.
-                            rename_files_list(i) = New String(file_name.Replace(old_string_to_replace, this_text_box_2.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_2.Text)))
+                            rename_files_list(i) = file_name.Replace(old_string_to_replace, this_text_box_2.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_2.Text))
 
                         Catch ex As Exception
                             rename_files_list(i) = file_name
@@ -387,7 +387,7 @@ Public Class Rename_Files
                             Try
                                 ' "Start" puts the text and counter before the whole name.
                                 ' Example: "A" + "01" + "song.mp3" gives "A01song.mp3".
-                                rename_files_list(i) = New String(add_text_box_3.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_3.Text) + file_name)
+                                rename_files_list(i) = add_text_box_3.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_3.Text) + file_name
                             Catch ex As Exception
                                 rename_files_list(i) = file_name
                             End Try
@@ -398,7 +398,7 @@ Public Class Rename_Files
                             Try
                                 ' Puts the text and counter before the extension. Example:
                                 ' "song.mp3", text "_", number 1, format "0" gives "song_1.mp3".
-                                rename_files_list(i) = New String(file_name.Substring(0, InStrRev(file_name, ".") - 1) + add_text_box_3.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_3.Text) + file_name.Substring(InStrRev(file_name, ".") - 1))
+                                rename_files_list(i) = file_name.Substring(0, InStrRev(file_name, ".") - 1) + add_text_box_3.Text + (i + Convert.ToInt32(start_number_box.Text)).ToString(number_format_list_3.Text) + file_name.Substring(InStrRev(file_name, ".") - 1)
                             Catch ex As Exception
                                 rename_files_list(i) = file_name
                             End Try
@@ -413,7 +413,7 @@ Public Class Rename_Files
                             Try
                                 ' Drops the first n characters of the full name. An n longer than
                                 ' the name throws and the name is kept.
-                                rename_files_list(i) = New String(file_name.Substring(Convert.ToInt32(num_of_char_box_4.Text)))
+                                rename_files_list(i) = file_name.Substring(Convert.ToInt32(num_of_char_box_4.Text))
                             Catch ex As Exception
                                 rename_files_list(i) = file_name
                             End Try
@@ -426,7 +426,7 @@ Public Class Rename_Files
                                 ' "movie.avi", n = 2: the dot is at index 5, so "mov" is kept and
                                 ' the result is "mov.avi". If n is larger than the part before the
                                 ' dot, the negative length throws and the name stays unchanged.
-                                rename_files_list(i) = New String(file_name.Substring(0, InStrRev(file_name, ".") - 1 - Convert.ToInt32(num_of_char_box_4.Text)) + file_name.Substring(InStrRev(file_name, ".") - 1))
+                                rename_files_list(i) = file_name.Substring(0, InStrRev(file_name, ".") - 1 - Convert.ToInt32(num_of_char_box_4.Text)) + file_name.Substring(InStrRev(file_name, ".") - 1)
                             Catch ex As Exception
                                 rename_files_list(i) = file_name
                             End Try
