@@ -489,7 +489,7 @@ Public Class Rename_Files
             name = (path & "\changed names log " & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "-" & Now.Minute & ".txt")
             log_file = My.Computer.FileSystem.OpenTextFileWriter(name, True)
             log_file.WriteLine("------  Rename Files Tool - Log File  ------")
-            log_file.WriteLine("Auto created at " & Now.Day & "/" & Now.Month & "/" & Now.Year & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & " by Rename Files Tool V1.0")
+            log_file.WriteLine("Auto created at " & Now.Day & "/" & Now.Month & "/" & Now.Year & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & " by Rename Files Tool V" & version)
             log_file.WriteLine("")
             log_file.WriteLine("Total of " & count.ToString & " files has been changed:")
             log_file.WriteLine("")
